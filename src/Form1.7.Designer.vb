@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents lbSekceSmazat As ComponentFactory.Krypton.Toolkit.KryptonListBox
+    Friend WithEvents KryptonListBox2 As ComponentFactory.Krypton.Toolkit.KryptonListBox
+    Friend WithEvents KryptonCheckButton1 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonLabel54 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton11 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel55 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonListBox3 As ComponentFactory.Krypton.Toolkit.KryptonListBox
+    Friend WithEvents KryptonGroup16 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel58 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton12 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblJumpNáhled As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents numUmístění As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents lbJumplistItems As ComponentFactory.Krypton.Toolkit.KryptonListBox
+    Friend WithEvents KryptonLabel61 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton13 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents Tab01Discovery As System.ComponentModel.BackgroundWorker
+    Friend WithEvents KryptonDropButton1 As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents cmStartPoložky As ComponentFactory.Krypton.Toolkit.KryptonContextMenu
+    Friend WithEvents comStartPoložky As ComponentFactory.Krypton.Toolkit.KryptonCommand
+    Friend WithEvents KryptonContextMenuItems1 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems
+    Friend WithEvents KryptonContextMenuItem1 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents TabBrowser As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents KryptonGroup17 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton14 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel60 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel62 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup18 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents webAdressa As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonButton15 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton16 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonGroup19 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel64 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel65 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbVyhledávač As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents tbSearchitem As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonButton17 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonGroup20 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents lblStatPoložek As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel56 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblStatCelkemSpuštěno As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel59 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonContextMenuItem2 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents KryptonCommand1 As ComponentFactory.Krypton.Toolkit.KryptonCommand
+    Friend WithEvents KryptonCheckButton2 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents KryptonLinkLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLabel66 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel63 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class
