@@ -10,9 +10,9 @@ Imports System.Security.Cryptography
 
 Partial Public Class Form1
     ''' <summary>
-    ''' The trailing backslash lets file names be appended directly, as ini7 does below.
+    ''' The trailing slash lets file names be appended directly, as ini7 does below.
     ''' </summary>
-    Dim apppath As String = My.Application.Info.DirectoryPath & "\"
+    Dim apppath As String = My.Application.Info.DirectoryPath & "/"
     ''' <summary>
     ''' This file is in the Windows system folder, so every user on the machine shares it, unlike
     ''' set.ini beside the program.

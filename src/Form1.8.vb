@@ -77,7 +77,7 @@ Partial Public Class Form1
     Private Sub KryptonListBox3_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles KryptonListBox3.SelectedIndexChanged
         Try
             ' Any failure clears the preview instead of keeping the previous picture.
-            KryptonCheckButton2.Values.Image = Image.FromFile(apppath & "logoSec\gesLogo" & ini7.ReadString("SectionImages", "si" & KryptonListBox3.SelectedItem, "") & ".png")
+            KryptonCheckButton2.Values.Image = Image.FromFile(apppath & "logoSec/gesLogo" & ini7.ReadString("SectionImages", "si" & KryptonListBox3.SelectedItem, "") & ".png")
         Catch ex As Exception
             KryptonCheckButton2.Values.Image = Nothing
         End Try
