@@ -1,3 +1,4 @@
+Imports System.Collections.Concurrent
 Imports System.IO
 Imports System.Reflection
 Imports System.Threading
@@ -14,24 +15,31 @@ Imports Gold_EasyStart.workIni
 Public Class Program
     Public Shared ReadOnly Složka As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
     Public Shared ReadOnly Klíče As String = Environment.GetFolderPath(Environment.SpecialFolder.System) & "\raldaTro.act"
-    ''' <summary>Where the stand-in for the desktop's opener (xdg-open) writes what it was handed.</summary>
-    Public Shared ReadOnly Otevřeno As String = Path.Combine(Path.GetTempPath(), "ges-otevreno.txt")
-
     Public Form As Form1
     Public ReadOnly Zprávy As New List(Of String)
     Public Odpověď As DialogResult = DialogResult.OK
     Public ReadOnly Ini As New IniReader(Path.Combine(Složka, "set.ini"))
     Public ReadOnly Ini7 As New IniReader(Path.Combine(Složka, "data7.ini"))
 
-    Shared Sub New()
-        Dim bin As String = Path.Combine(Path.GetTempPath(), "ges-bin")
-        Directory.CreateDirectory(bin)
-        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" >> '" & Otevřeno & "'" & vbLf)
-        Process.Start("chmod", "+x " & Path.Combine(bin, "xdg-open")).WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
-    End Sub
+    ''' <summary>
+    ''' The tests' one UI thread: Windows Forms under Mono marshals a worker's completion to the
+    ''' thread that created the first control, so every form of the run lives on this thread.
+    ''' </summary>
+    Private Shared ReadOnly Úlohy As BlockingCollection(Of Action) = UIVlákno()
 
-    ''' <summary>Clears the program's data files, then runs the test on a thread of its own.</summary>
+    Private Shared Function UIVlákno() As BlockingCollection(Of Action)
+        Dim fronta As New BlockingCollection(Of Action)
+        Dim vlákno As New Thread(Sub()
+                                     For Each úloha As Action In fronta.GetConsumingEnumerable()
+                                         úloha()
+                                     Next
+                                 End Sub) With {.IsBackground = True}
+        vlákno.SetApartmentState(ApartmentState.STA)
+        vlákno.Start()
+        Return fronta
+    End Function
+
+    ''' <summary>Clears the program's data files, then runs the test on the UI thread.</summary>
     Public Shared Sub Spusť(ByVal test As Action(Of Program), Optional ByVal argumenty As String() = Nothing, Optional ByVal příprava As Action(Of Program) = Nothing, Optional ByVal čekatNaOkno As Boolean = True)
         For Each soubor As String In {"set.ini", "data7.ini", "dwn.txt", "dwn"}
             File.Delete(Path.Combine(Složka, soubor))
@@ -41,20 +49,18 @@ Public Class Program
         Next
         Directory.CreateDirectory(Path.Combine(Složka, "hry"))
         File.Delete(Klíče)
-        File.Delete(Otevřeno)
         Dim chyba As Exception = Nothing
-        Dim vlákno As New Thread(
-            Sub()
-                Dim p As New Program
-                Try
-                    p.Běh(test, If(argumenty, {}), příprava, čekatNaOkno)
-                Catch ex As Exception
-                    chyba = ex
-                End Try
-            End Sub)
-        vlákno.SetApartmentState(ApartmentState.STA)
-        vlákno.Start()
-        If Not vlákno.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the test did not end")
+        Dim hotovo As New ManualResetEventSlim()
+        Úlohy.Add(Sub()
+                      Try
+                          Dim p As New Program
+                          p.Běh(test, If(argumenty, {}), příprava, čekatNaOkno)
+                      Catch ex As Exception
+                          chyba = ex
+                      End Try
+                      hotovo.Set()
+                  End Sub)
+        If Not hotovo.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("the test did not end")
         File.Delete(Klíče)
         If chyba IsNot Nothing Then Throw New Exception(chyba.Message, chyba)
     End Sub
@@ -124,6 +130,11 @@ Public Class Program
             Čekej(20)
         Loop
     End Sub
+
+    Public Function ČekejNaSoubor(ByVal cesta As String) As Boolean
+        ČekejNa(Function() File.Exists(cesta), 5000)
+        Return File.Exists(cesta)
+    End Function
 
     ''' <summary>An item in data7.ini as the item editor writes it.</summary>
     Public Sub Položka(ByVal název As String, ByVal cesta As String, Optional ByVal zpráva As String = "", Optional ByVal obrázek1 As String = "", Optional ByVal obrázek2 As String = "")
