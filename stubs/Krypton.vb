@@ -461,7 +461,7 @@ Namespace ComponentFactory.Krypton.Toolkit
                     nabídka.Items.Add(položka.Text, Nothing, Sub() If příkaz IsNot Nothing Then příkaz.PerformExecute())
                 Next
             Next
-            nabídka.Show(caller, caller.PointToClient(screenPt))
+            nabídka.Show(screenPt)
             Return True
         End Function
     End Class
