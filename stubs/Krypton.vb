@@ -397,6 +397,11 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property DrawBackground As Boolean
         Public Property PaletteMode As PaletteMode
         Public Property TrackBarSize As PaletteTrackBarSize
+
+        Public Sub New()
+            AutoSize = False
+            TickStyle = TickStyle.None
+        End Sub
     End Class
 
     Public Class KryptonBorderEdge

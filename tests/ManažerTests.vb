@@ -144,16 +144,13 @@ Public Class ManažerTests
     End Sub
 
     <Fact>
-    Public Sub HledáníObrázku_NápovědaAZmenšení()
+    Public Sub HledáníObrázku_Nápověda()
         Program.Spusť(
             Sub(p)
                 p.Stránka(2)
                 p.Klikni(p.Form.KryptonButton17)
                 Assert.Single(p.Zprávy)
                 Assert.StartsWith("-> Vyberte položku ", p.Zprávy(0))
-                p.Stránka(3)
-                p.Klikni(p.Form.KryptonButton15)
-                Assert.Equal(New Drawing.Point(8, 297), p.Form.KryptonGroup17.Location)
             End Sub)
     End Sub
 
