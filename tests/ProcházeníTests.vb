@@ -247,7 +247,7 @@ Public Class ProcházeníTests
                 p.Klikni(p.Form.btnS1)
                 p.Klikni(p.Form.btnP3)
                 p.Form.KryptonContextMenuItem2.KryptonCommand.PerformExecute()
-                p.Čekej(100)
+                p.ČekejNa(Function() p.Form.TabControl.SelectedTabPage Is p.Form.TabManager, 3000)
                 Assert.Same(p.Form.TabManager, p.Form.TabControl.SelectedTabPage)
                 Assert.Equal("Kalkulačka", p.Form.tbNázev.Text)
                 Assert.Equal(Path.Combine(Program.Složka, "hry", "chybí.sh"), p.Form.tbCíl.Text)
