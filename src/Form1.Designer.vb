@@ -730,9 +730,6 @@ Partial Class Form1
         '
         Me.timNeaktivováno.Interval = 30
         '
-        'bgwActDateDown
-        '
-        '
         'ToolTip1
         '
         Me.ToolTip1.SetToolTip(Me.KryptonCheckButton21, "Obrázek číslo 1")
