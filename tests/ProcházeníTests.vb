@@ -163,7 +163,7 @@ Public Class ProcházeníTests
     End Sub
 
     Private Shared Sub Spuštěná(ByVal p As Program, ByVal název As String, ByVal skóre As Integer)
-        Assert.True(File.Exists(Path.Combine(Program.Složka, "hry", "hra.sh.spuštěno")) OrElse p.ČekejNaSoubor(Path.Combine(Program.Složka, "hry", "hra.sh.spuštěno")))
+        Assert.True(p.ČekejNaSoubor(Path.Combine(Program.Složka, "hry", "hra.sh.spuštěno")))
         Assert.Equal(skóre, p.Ini7.ReadInteger(název, "Score", 0))
         Assert.Equal(skóre, p.Ini7.ReadInteger("Global", "Score", 0))
         Assert.Equal(název, p.Ini7.ReadString("TopScore", "ts0"))

@@ -10,14 +10,14 @@ Imports Gold_EasyStart.workIni
 
 ''' <summary>
 ''' Starts the program's Form1 as the program does, in the program's own folder (the test output
-''' folder), with fresh data files; answers the message boxes it opens and records their texts.
+''' folder), with fresh data files; answers the message boxes it opens with their first button
+''' and records their texts.
 ''' </summary>
 Public Class Program
     Public Shared ReadOnly Složka As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
     Public Shared ReadOnly Klíče As String = Environment.GetFolderPath(Environment.SpecialFolder.System) & "\raldaTro.act"
     Public Form As Form1
     Public ReadOnly Zprávy As New List(Of String)
-    Public Odpověď As DialogResult = DialogResult.OK
     Public ReadOnly Ini As New IniReader(Path.Combine(Složka, "set.ini"))
     Public ReadOnly Ini7 As New IniReader(Path.Combine(Složka, "data7.ini"))
 
@@ -89,9 +89,7 @@ Public Class Program
             If okno.GetType().Name <> "MessageBoxForm" OrElse Not okno.Visible Then Continue For
             Zprávy.Add(CStr(Pole(okno, "msgbox_text")))
             Dim tlačítka As Button() = Pole(okno, "buttons")
-            Dim tlačítko As Button = tlačítka.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = Odpověď)
-            If tlačítko Is Nothing Then tlačítko = tlačítka.First(Function(b) b IsNot Nothing)
-            tlačítko.PerformClick()
+            tlačítka.First(Function(b) b IsNot Nothing).PerformClick()
         Next
     End Sub
 
