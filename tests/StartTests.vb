@@ -12,6 +12,8 @@ Public Class StartTests
                 Assert.Equal({"Domů", "Procházení", "Manažer položek", "Možnosti položek", "Aktivace", "Nastavení", "O programu"},
                              Enumerable.Range(0, 7).Select(Function(i) p.Form.TabControl.TabPages(i).Text).ToArray())
                 Assert.Equal(New Drawing.Point(100, 120), p.Form.Location)
+                ' not scaled past the fixed window: "Uložit" stays where the designer put it (stubs/fonts.conf)
+                Assert.Equal(New Drawing.Point(696, 291), p.Form.KryptonButton7.Location)
                 Assert.Equal("5", p.Form.lblStatSumStart.Text)
                 Assert.Equal("14.12.2026 20:00", p.Form.lblStatLastStart.Text)
                 Assert.Equal(5, p.Ini.ReadInteger("Stat", "StSum", 0))
