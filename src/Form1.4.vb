@@ -27,7 +27,7 @@ Partial Public Class Form1
             End Try
         ElseIf TabControl.SelectedTabPageIndex = 1 Then 'Discovery tagpage
 
-            Tab01Discovery.RunWorkerAsync()
+            If Tab01Discovery.IsBusy Then TabO1Discovery_DoWork(Nothing, Nothing) Else Tab01Discovery.RunWorkerAsync()
 
             Dim sou As String
 
@@ -316,6 +316,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TabO1Discovery_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Tab01Discovery.DoWork
+        If InvokeRequired Then Invoke(New DoWorkEventHandler(AddressOf TabO1Discovery_DoWork), sender, e) : Exit Sub
         If btnSTop.Checked = True Then
             loadtop()
         End If

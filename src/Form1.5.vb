@@ -47,6 +47,7 @@ Partial Public Class Form1
                 Me.Refresh()
             End If
         Catch ex As Exception
+            FileClose(1)
             btnStáhnouNovouVerzi.Visible = False
             Me.panAktual.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255) '- Krypton má vlastní barvy
             Me.Refresh()
@@ -57,7 +58,7 @@ Partial Public Class Form1
 
     Private Sub btnStáhnouNovouVerzi_Click(sender As System.Object, e As System.EventArgs) Handles btnStáhnouNovouVerzi.Click
         Dim name As New WebBrowser
-        name.Url = New Uri("http://vendor.example/download/ges.exe")
+        name.Url = New Uri("https://vendor.example/download/ges.exe")
     End Sub
 
     Private Sub timNeaktivováno_Tick(sender As System.Object, e As System.EventArgs) Handles timNeaktivováno.Tick

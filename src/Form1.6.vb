@@ -73,7 +73,7 @@ Partial Public Class Form1
         btnP8.Text = ini7.ReadString("ItemsSection" & zvolenásekce, "Item8", "")
         btnP9.Text = ini7.ReadString("ItemsSection" & zvolenásekce, "Item9", "")
         btnP10.Text = ini7.ReadString("ItemsSection" & zvolenásekce, "Item10", "")
-        bgLoadIconItems.RunWorkerAsync()
+        If bgLoadIconItems.IsBusy Then bgLoadIconItems_DoWork(Nothing, Nothing) Else bgLoadIconItems.RunWorkerAsync()
         pbImage.Image = My.Resources.GES_logobanner
         ' The global score must be numeric; CInt throws on any other text.
         skore = ini7.ReadString("Global", "Score", CStr(0))
@@ -89,8 +89,10 @@ Partial Public Class Form1
     Public Function iconimage(ByVal path As String, ByVal width As Integer, ByVal height As Integer) As Image
         Dim ikona As System.Drawing.Icon = System.Drawing.Icon.ExtractAssociatedIcon(path)
         Dim obrázek As Image = ikona.ToBitmap()
-        obrázek = New Bitmap(obrázek, width, height)
-        Return obrázek
+        ikona.Dispose()
+        Dim zmenšený As Image = New Bitmap(obrázek, width, height)
+        obrázek.Dispose()
+        Return zmenšený
     End Function
 
     ''' <summary>
@@ -146,7 +148,7 @@ Partial Public Class Form1
             ' Must come before RunWorkerAsync, because the worker reads the item's INI section
             ' from lblNázev.Text.
             lblNázev.Text = zvolenápoložka
-            bwLoadPicture.RunWorkerAsync()
+            If bwLoadPicture.IsBusy Then bgLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
         End If
     End Sub
 
@@ -156,6 +158,7 @@ Partial Public Class Form1
     ''' check button of whichever picture loaded is checked.
     ''' </summary>
     Private Sub bgLoadPicture_DoWork(sender As Object, e As DoWorkEventArgs) Handles bwLoadPicture.DoWork
+        If InvokeRequired Then Invoke(New DoWorkEventHandler(AddressOf bgLoadPicture_DoWork), sender, e) : Exit Sub
         If imgpath = "ImageIco" Then
             Try
                 Dim Obrsi As String = getShorcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
@@ -171,7 +174,7 @@ Partial Public Class Form1
             Try
                 ' The default "-" is not a valid file, so a missing key throws here and falls
                 ' through to the next fallback.
-                Dim Obrsi As System.Drawing.Image = Bitmap.FromFile(ini7.ReadString(lblNázev.Text, imgpath, "-"))
+                Dim Obrsi As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 pbImage.Image = Obrsi
                 KryptonCheckButton21.Checked = True
@@ -181,7 +184,7 @@ Partial Public Class Form1
             ' imgpath is rewritten to the image being tried and keeps that value after this call.
             imgpath = "Image2"
             Try
-                Dim Obrsi As System.Drawing.Image = Bitmap.FromFile(ini7.ReadString(lblNázev.Text, imgpath, "-"))
+                Dim Obrsi As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 KryptonCheckButton22.Checked = True
                 pbImage.Image = Obrsi
@@ -200,7 +203,7 @@ Partial Public Class Form1
         End If
         If imgpath = "Image2" Then
             Try
-                Dim Obrsi As System.Drawing.Image = Bitmap.FromFile(ini7.ReadString(lblNázev.Text, imgpath, "-"))
+                Dim Obrsi As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 pbImage.Image = Obrsi
                 KryptonCheckButton22.Checked = True
@@ -209,7 +212,7 @@ Partial Public Class Form1
             End Try
             imgpath = "Image1"
             Try
-                Dim Obrsi As System.Drawing.Image = Bitmap.FromFile(ini7.ReadString(lblNázev.Text, imgpath, "-"))
+                Dim Obrsi As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 pbImage.Image = Obrsi
                 KryptonCheckButton21.Checked = True
@@ -228,25 +231,25 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Restarts the picture worker for a different image. RunWorkerAsync throws if the worker is
-    ''' still busy with the previous load.
+    ''' Restarts the picture worker for a different image. While the worker is still busy with the
+    ''' previous load, the picture is loaded at once instead.
     ''' </summary>
     Private Sub KryptonCheckButton21_Click(sender As Object, e As System.EventArgs) Handles KryptonCheckButton21.Click
         imgpath = "Image1"
         pbImage.SizeMode = PictureBoxSizeMode.Zoom
-        bwLoadPicture.RunWorkerAsync()
+        If bwLoadPicture.IsBusy Then bgLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
     End Sub
 
     Private Sub KryptonCheckButton22_Click(sender As Object, e As System.EventArgs) Handles KryptonCheckButton22.Click
         imgpath = "Image2"
         pbImage.SizeMode = PictureBoxSizeMode.Zoom
-        bwLoadPicture.RunWorkerAsync()
+        If bwLoadPicture.IsBusy Then bgLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
     End Sub
 
     Private Sub KryptonCheckButton23_Click(sender As Object, e As System.EventArgs) Handles KryptonCheckButton23.Click
         imgpath = "ImageIco"
         pbImage.SizeMode = PictureBoxSizeMode.CenterImage
-        bwLoadPicture.RunWorkerAsync()
+        If bwLoadPicture.IsBusy Then bgLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
     End Sub
     ''' <summary>
     ''' A button's text is the item name, which is also the item's INI section name.
@@ -383,28 +386,20 @@ Partial Public Class Form1
         For i = 0 To 999 Step 1
             Dim názevPoložky As String = ini7.ReadString("AllItems", "ai" & i + 1, "")
             Dim lblscore As Integer = ini7.ReadInteger(názevPoložky, "score", 0)
-            ' Pads the score to three digits so that string sorting matches numeric order. For
-            ' example, score 7 for "Doom" becomes "007Doom" and score 42 becomes "042...". The
-            ' cases cover scores 0 to 999 only.
-            Select Case lblscore
-                Case 0 To 9
-                    zcomp = "00"
-                Case 10 To 99
-                    zcomp = "0"
-                Case 100 To 999
-                    zcomp = ""
-            End Select
-            ts(i) = zcomp & lblscore & názevPoložky
+            ' Pads the score to ten digits, the widest Integer, so that string sorting matches
+            ' numeric order. For example, score 7 for "Doom" becomes "0000000007Doom".
+            zcomp = Format(lblscore, "0000000000")
+            ts(i) = zcomp & názevPoložky
         Next
         ' Sort then reverse gives the highest score first. Equal scores end up ordered by name in
-        ' reverse. Empty slots become "000" and sort last.
+        ' reverse. Empty slots become "0000000000" and sort last.
         Array.Sort(ts)
         Array.Reverse(ts)
 
         For i = 0 To 9 Step 1
             zcomp = ts(i)
-            ' Drops the three-digit score prefix so that only the item name is stored.
-            zcomp = zcomp.Remove(0, 3)
+            ' Drops the ten-digit score prefix so that only the item name is stored.
+            zcomp = zcomp.Remove(0, 10)
             ini7.Write("TopScore", "ts" & i, zcomp)
         Next
 

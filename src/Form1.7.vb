@@ -19,6 +19,7 @@ Partial Public Class Form1
 
 #Region "plochapanel"
     Private Sub bgLoadIconItems_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgLoadIconItems.DoWork
+        If InvokeRequired Then Invoke(New DoWorkEventHandler(AddressOf bgLoadIconItems_DoWork), sender, e) : Exit Sub
         Try
             ' Each button's Text is the INI section name of its item. A failure clears only that
             ' button's icon, and the remaining buttons still load.
@@ -142,7 +143,7 @@ Partial Public Class Form1
         Try
             ' Both image fields share pbTest, so the field changed last is the one shown. An empty
             ' field throws here and is passed over silently.
-            pbTest.Image = Image.FromFile(tbObrázek1.Text)
+            pbTest.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(tbObrázek1.Text)))
         Catch ex As Exception
             If tbObrázek1.Text = "" Then
             Else
@@ -157,7 +158,7 @@ Partial Public Class Form1
 
     Private Sub tbObrázek2_TextChanged(sender As System.Object, e As System.EventArgs) Handles tbObrázek2.TextChanged
         Try
-            pbTest.Image = Image.FromFile(tbObrázek2.Text)
+            pbTest.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(tbObrázek2.Text)))
         Catch ex As Exception
             If tbObrázek2.Text = "" Then
             Else
@@ -314,7 +315,7 @@ Partial Public Class Form1
             Refresh()
 
             'zvýraznění položky
-            For i As Integer = 0 To lbManUmístění.Items.Count
+            For i As Integer = 0 To lbManUmístění.Items.Count - 1
                 If lbManUmístění.Items.Item(i) = tbNázev.Text Then
                     lbManUmístění.SetSelected(i, True)
                     ' The same index is selected in lbEditorÚprava, which relies on both lists
@@ -360,7 +361,7 @@ Partial Public Class Form1
             KryptonNumericUpDown1_ValueChanged_1(Nothing, Nothing)
             MsgBox("Položka umístěna na zvolenou pozici")
         Catch ex As Exception
-
+            MsgBox("Vyskytla se chyba při umísťování položky: " & ex.Message)
         End Try
     End Sub
 

@@ -218,7 +218,7 @@ Partial Public Class Form1
             KryptonButton15.Enabled = True
             ' "*GES*" in the stored address is replaced by the search text. The panel is already
             ' enlarged, so a bad address still leaves it enlarged with KryptonButton15 enabled.
-            WebBrowser1.Url = New Uri(webAdressa.Text.Replace("*GES*", tbSearchitem.Text))
+            WebBrowser1.Url = New Uri(webAdressa.Text.Replace("*GES*", Uri.EscapeDataString(tbSearchitem.Text)))
         Catch ex As Exception
             MsgBox("Chybná adresa")
         End Try

@@ -37,7 +37,8 @@ Public Class ManažerTests
             příprava:=Sub(p) p.Ini7.Write("AllItems", "ai1", "Stará"))
     End Sub
 
-    ''' <summary>The save's input checks, and a second save of one name keeps one AllItems entry.</summary>
+    ''' <summary>The save's input checks, a second save of one name keeps one AllItems entry, and a
+    ''' name that the list shows trimmed still saves.</summary>
     <Fact>
     Public Sub Uložit_KontrolaVstupuABezDuplicit()
         Program.Spusť(
@@ -61,6 +62,9 @@ Public Class ManažerTests
                 Assert.Equal("Změněný", p.Ini7.ReadString("Hra", "Label"))
                 Assert.Equal(cíl, p.Ini7.ReadString("Hra", "Path"))
                 Assert.False(Directory.Exists(Path.Combine(Program.Složka, "shortcut")))
+                Vyplň(p, "Hra ", cíl)
+                p.Klikni(p.Form.KryptonButton7)
+                Assert.Equal("Položka uložena; nezapomeňte položku umístit na konkrétní pozici", p.Zprávy.Last())
             End Sub)
     End Sub
 

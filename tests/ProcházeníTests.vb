@@ -85,7 +85,7 @@ Public Class ProcházeníTests
                       End Sub)
     End Sub
 
-    ''' <summary>createTop10: three-digit padding, highest first, empty slots last, score read case-blind.</summary>
+    ''' <summary>createTop10: highest first, empty slots last, score read case-blind.</summary>
     <Fact>
     Public Sub TopDeset_Pravidla()
         Program.Spusť(
@@ -155,11 +155,45 @@ Public Class ProcházeníTests
                 p.Klikni(f.btnP1)
                 Assert.Equal(New Drawing.Size(64, 64), f.pbImage.Image.Size)
                 Assert.True(f.KryptonCheckButton23.Checked)
-            End Sub,
-            příprava:=Sub(p)
-                          Sekce1(p)
-                          p.Ini7.Write("Kalkulačka", "Image1", Program.Obrázek("kalk1.png", 12, 9))
-                      End Sub)
+            End Sub, příprava:=AddressOf Sekce1SObrázkem)
+    End Sub
+
+    Private Shared Sub Sekce1SObrázkem(ByVal p As Program)
+        Sekce1(p)
+        p.Ini7.Write("Kalkulačka", "Image1", Program.Obrázek("kalk1.png", 12, 9))
+    End Sub
+
+    ''' <summary>The loads in the background reach the controls on the window's thread (checked as
+    ''' under a debugger); a tab, section, item or picture chosen while a load still runs loads too.</summary>
+    <Fact>
+    Public Sub Detail_VolbaBěhemNačítání()
+        Program.Spusť(
+            Sub(p)
+                Dim f As Gold_EasyStart.Form1 = p.Form
+                Control.CheckForIllegalCrossThreadCalls = True
+                Try
+                    f.TabControl.SelectedTabPageIndex = 1
+                    f.TabControl.SelectedTabPageIndex = 0
+                    p.Stránka(1)
+                    p.Klikni(f.btnS1)
+                    Assert.Equal(New Drawing.Size(28, 28), f.btnP1.Values.Image.Size)
+                    p.Klikni(f.btnP3)
+                    Assert.Equal(New Drawing.Size(12, 9), f.pbImage.Image.Size)
+                    p.Vyvolej(f.btnS3, "OnClick", EventArgs.Empty, 0)
+                    p.Klikni(f.btnS1)
+                    Assert.Equal("Hra", f.btnP1.Text)
+                    p.Vyvolej(f.btnP1, "OnClick", EventArgs.Empty, 0)
+                    p.Klikni(f.btnP3)
+                    Assert.Equal("Kalkulačka", f.lblNázev.Text)
+                    Assert.Equal(New Drawing.Size(12, 9), f.pbImage.Image.Size)
+                    p.Vyvolej(f.KryptonCheckButton23, "OnClick", EventArgs.Empty, 0)
+                    p.Klikni(f.KryptonCheckButton21)
+                    Assert.Equal(New Drawing.Size(12, 9), f.pbImage.Image.Size)
+                    Assert.True(f.KryptonCheckButton21.Checked)
+                Finally
+                    Control.CheckForIllegalCrossThreadCalls = False
+                End Try
+            End Sub, příprava:=AddressOf Sekce1SObrázkem)
     End Sub
 
     Private Shared Sub Spuštěná(ByVal p As Program, ByVal název As String, ByVal skóre As Integer)

@@ -98,9 +98,9 @@ Public Class Program
     End Function
 
     ''' <summary>Raises a control's own event as a user's action does (OnClick, OnKeyDown...).</summary>
-    Public Sub Vyvolej(ByVal ovládací As Object, ByVal metoda As String, ByVal argument As EventArgs)
+    Public Sub Vyvolej(ByVal ovládací As Object, ByVal metoda As String, ByVal argument As EventArgs, Optional ByVal čekat As Integer = 100)
         ovládací.GetType().GetMethod(metoda, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {argument.GetType()}, Nothing).Invoke(ovládací, {argument})
-        Čekej(100)
+        If čekat > 0 Then Čekej(čekat)
     End Sub
 
     Public Sub Klikni(ByVal ovládací As Object)
