@@ -100,7 +100,7 @@ Partial Public Class Form1
     ''' gspExist to "nolnk" when the shortcut can't be read. gspExist is reset on every call, so it
     ''' describes only the last call.
     ''' </summary>
-    Public Function getShorcutPath(ByVal path As String) As String
+    Public Function getShortcutPath(ByVal path As String) As String
         Dim cesta As String = Nothing
         Dim shell As Object = CreateObject("WScript.Shell")
         gspExist = ""
@@ -148,7 +148,7 @@ Partial Public Class Form1
             ' Must come before RunWorkerAsync, because the worker reads the item's INI section
             ' from lblNázev.Text.
             lblNázev.Text = zvolenápoložka
-            If bwLoadPicture.IsBusy Then bgLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
+            If bwLoadPicture.IsBusy Then bwLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
         End If
     End Sub
 
@@ -157,12 +157,12 @@ Partial Public Class Form1
     ''' back to Image1, then both fall back to the shortcut's icon and finally the logo banner. The
     ''' check button of whichever picture loaded is checked.
     ''' </summary>
-    Private Sub bgLoadPicture_DoWork(sender As Object, e As DoWorkEventArgs) Handles bwLoadPicture.DoWork
-        If InvokeRequired Then Invoke(New DoWorkEventHandler(AddressOf bgLoadPicture_DoWork), sender, e) : Exit Sub
+    Private Sub bwLoadPicture_DoWork(sender As Object, e As DoWorkEventArgs) Handles bwLoadPicture.DoWork
+        If InvokeRequired Then Invoke(New DoWorkEventHandler(AddressOf bwLoadPicture_DoWork), sender, e) : Exit Sub
         If imgpath = "ImageIco" Then
             Try
-                Dim Obrsi As String = getShorcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
-                pbImage.Image = Me.iconimage(Obrsi, 64, 64)
+                Dim cíl As String = getShortcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
+                pbImage.Image = Me.iconimage(cíl, 64, 64)
                 pbImage.SizeMode = PictureBoxSizeMode.CenterImage
             Catch ex As Exception
                 pbImage.Image = My.Resources.GES_logobanner
@@ -174,9 +174,9 @@ Partial Public Class Form1
             Try
                 ' The default "-" is not a valid file, so a missing key throws here and falls
                 ' through to the next fallback.
-                Dim Obrsi As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
+                Dim obrázek As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
-                pbImage.Image = Obrsi
+                pbImage.Image = obrázek
                 KryptonCheckButton21.Checked = True
                 Exit Sub
             Catch ex As Exception
@@ -184,16 +184,16 @@ Partial Public Class Form1
             ' imgpath is rewritten to the image being tried and keeps that value after this call.
             imgpath = "Image2"
             Try
-                Dim Obrsi As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
+                Dim obrázek As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 KryptonCheckButton22.Checked = True
-                pbImage.Image = Obrsi
+                pbImage.Image = obrázek
                 Exit Sub
             Catch ex As Exception
             End Try
             Try
-                Dim Obrsi As String = getShorcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
-                pbImage.Image = Me.iconimage(Obrsi, 64, 64)
+                Dim cíl As String = getShortcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
+                pbImage.Image = Me.iconimage(cíl, 64, 64)
                 pbImage.SizeMode = PictureBoxSizeMode.CenterImage
                 KryptonCheckButton23.Checked = True
             Catch ex As Exception
@@ -203,25 +203,25 @@ Partial Public Class Form1
         End If
         If imgpath = "Image2" Then
             Try
-                Dim Obrsi As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
+                Dim obrázek As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
-                pbImage.Image = Obrsi
+                pbImage.Image = obrázek
                 KryptonCheckButton22.Checked = True
                 Exit Sub
             Catch ex As Exception
             End Try
             imgpath = "Image1"
             Try
-                Dim Obrsi As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
+                Dim obrázek As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
-                pbImage.Image = Obrsi
+                pbImage.Image = obrázek
                 KryptonCheckButton21.Checked = True
                 Exit Sub
             Catch ex As Exception
             End Try
             Try
-                Dim Obrsi As String = getShorcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
-                pbImage.Image = Me.iconimage(Obrsi, 64, 64)
+                Dim cíl As String = getShortcutPath(ini7.ReadString(lblNázev.Text, "Path", ""))
+                pbImage.Image = Me.iconimage(cíl, 64, 64)
                 pbImage.SizeMode = PictureBoxSizeMode.CenterImage
                 KryptonCheckButton23.Checked = True
             Catch ex As Exception
@@ -237,19 +237,19 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton21_Click(sender As Object, e As System.EventArgs) Handles KryptonCheckButton21.Click
         imgpath = "Image1"
         pbImage.SizeMode = PictureBoxSizeMode.Zoom
-        If bwLoadPicture.IsBusy Then bgLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
+        If bwLoadPicture.IsBusy Then bwLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
     End Sub
 
     Private Sub KryptonCheckButton22_Click(sender As Object, e As System.EventArgs) Handles KryptonCheckButton22.Click
         imgpath = "Image2"
         pbImage.SizeMode = PictureBoxSizeMode.Zoom
-        If bwLoadPicture.IsBusy Then bgLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
+        If bwLoadPicture.IsBusy Then bwLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
     End Sub
 
     Private Sub KryptonCheckButton23_Click(sender As Object, e As System.EventArgs) Handles KryptonCheckButton23.Click
         imgpath = "ImageIco"
         pbImage.SizeMode = PictureBoxSizeMode.CenterImage
-        If bwLoadPicture.IsBusy Then bgLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
+        If bwLoadPicture.IsBusy Then bwLoadPicture_DoWork(Nothing, Nothing) Else bwLoadPicture.RunWorkerAsync()
     End Sub
     ''' <summary>
     ''' A button's text is the item name, which is also the item's INI section name.
@@ -425,52 +425,52 @@ Partial Public Class Form1
         btnP10.Text = ini7.ReadString("TopScore", "ts9", "")
 
         Try
-            btnP1.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP1.Text, "Path", "")), 28, 28)
+            btnP1.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP1.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP1.Values.Image = Nothing
         End Try
         Try
-            btnP2.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP2.Text, "Path", "")), 28, 28)
+            btnP2.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP2.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP2.Values.Image = Nothing
         End Try
         Try
-            btnP3.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP3.Text, "Path", "")), 28, 28)
+            btnP3.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP3.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP3.Values.Image = Nothing
         End Try
         Try
-            btnP4.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP4.Text, "Path", "")), 28, 28)
+            btnP4.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP4.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP4.Values.Image = Nothing
         End Try
         Try
-            btnP5.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP5.Text, "Path", "")), 28, 28)
+            btnP5.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP5.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP5.Values.Image = Nothing
         End Try
         Try
-            btnP6.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP6.Text, "Path", "")), 28, 28)
+            btnP6.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP6.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP6.Values.Image = Nothing
         End Try
         Try
-            btnP7.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP7.Text, "Path", "")), 28, 28)
+            btnP7.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP7.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP7.Values.Image = Nothing
         End Try
         Try
-            btnP8.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP8.Text, "Path", "")), 28, 28)
+            btnP8.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP8.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP8.Values.Image = Nothing
         End Try
         Try
-            btnP9.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP9.Text, "Path", "")), 28, 28)
+            btnP9.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP9.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP9.Values.Image = Nothing
         End Try
         Try
-            btnP10.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP10.Text, "Path", "")), 28, 28)
+            btnP10.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP10.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP10.Values.Image = Nothing
         End Try

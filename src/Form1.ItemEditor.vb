@@ -23,52 +23,52 @@ Partial Public Class Form1
         Try
             ' Each button's Text is the INI section name of its item. A failure clears only that
             ' button's icon, and the remaining buttons still load.
-            btnP1.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP1.Text, "Path", "")), 28, 28)
+            btnP1.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP1.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP1.Values.Image = Nothing
         End Try
         Try
-            btnP2.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP2.Text, "Path", "")), 28, 28)
+            btnP2.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP2.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP2.Values.Image = Nothing
         End Try
         Try
-            btnP3.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP3.Text, "Path", "")), 28, 28)
+            btnP3.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP3.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP3.Values.Image = Nothing
         End Try
         Try
-            btnP4.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP4.Text, "Path", "")), 28, 28)
+            btnP4.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP4.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP4.Values.Image = Nothing
         End Try
         Try
-            btnP5.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP5.Text, "Path", "")), 28, 28)
+            btnP5.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP5.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP5.Values.Image = Nothing
         End Try
         Try
-            btnP6.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP6.Text, "Path", "")), 28, 28)
+            btnP6.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP6.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP6.Values.Image = Nothing
         End Try
         Try
-            btnP7.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP7.Text, "Path", "")), 28, 28)
+            btnP7.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP7.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP7.Values.Image = Nothing
         End Try
         Try
-            btnP8.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP8.Text, "Path", "")), 28, 28)
+            btnP8.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP8.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP8.Values.Image = Nothing
         End Try
         Try
-            btnP9.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP9.Text, "Path", "")), 28, 28)
+            btnP9.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP9.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP9.Values.Image = Nothing
         End Try
         Try
-            btnP10.Values.Image = iconimage(getShorcutPath(ini7.ReadString(btnP10.Text, "Path", "")), 28, 28)
+            btnP10.Values.Image = iconimage(getShortcutPath(ini7.ReadString(btnP10.Text, "Path", "")), 28, 28)
         Catch ex As Exception
             btnP10.Values.Image = Nothing
         End Try
@@ -91,7 +91,7 @@ Partial Public Class Form1
         tbPopisek.Text = ini7.ReadString(tbNázev.Text, "Label", "")
         tbZpráva.Text = ini7.ReadString(tbNázev.Text, "Message", "")
 
-        If My.Computer.FileSystem.FileExists(getShorcutPath(tbCíl.Text)) Then
+        If My.Computer.FileSystem.FileExists(getShortcutPath(tbCíl.Text)) Then
             tbCíl.Size = New Size(436, 20)
         Else
             If gspExist = "nolnk" Then  'zkratka na kterou je odkázáno neexistuje. A nejedná se o zástupce
@@ -307,7 +307,7 @@ Partial Public Class Form1
                     Exit For
                 End Try
             Next
-            XtraTabControl2_SelectedPageChanged(Nothing, Nothing)
+            TabControl_SelectedPageChanged(Nothing, Nothing)
             '--------------------------------
 
             MsgBox("Položka uložena; nezapomeňte položku umístit na konkrétní pozici")
@@ -337,7 +337,7 @@ Partial Public Class Form1
     End Sub
 
     '---automatické zobrazení banertextu z výběru v numericupdown
-    Private Sub KryptonNumericUpDown1_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles numSekce.ValueChanged
+    Private Sub numSekce_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numSekce.ValueChanged
         lblNáhledSekce.Text = "Náhled zvolené sekce"
         For I As Integer = 1 To 10
             Try
@@ -358,7 +358,7 @@ Partial Public Class Form1
             ' This overwrites whatever item held the position, and the same item may be placed at
             ' several positions.
             ini7.Write("ItemsSection" & numSekce.Value, "Item" & numPoložka.Value, lbManUmístění.SelectedItem)
-            KryptonNumericUpDown1_ValueChanged_1(Nothing, Nothing)
+            numSekce_ValueChanged(Nothing, Nothing)
             MsgBox("Položka umístěna na zvolenou pozici")
         Catch ex As Exception
             MsgBox("Vyskytla se chyba při umísťování položky: " & ex.Message)
@@ -424,7 +424,7 @@ Partial Public Class Form1
                     End Try
                 Next
             Next
-            XtraTabControl2_SelectedPageChanged(Nothing, Nothing)
+            TabControl_SelectedPageChanged(Nothing, Nothing)
             '----
             MsgBox("Položka smazána")
         End If

@@ -86,21 +86,21 @@ Partial Public Class Form1
     Private Sub KryptonDropButton1_Click(sender As System.Object, e As System.EventArgs) Handles KryptonDropButton1.Click
         Dim soubor As Boolean = False
 
-        Dim prnsl As String = ini7.ReadString(zvolenápoložka, "Path", "error")
+        Dim extension As String = ini7.ReadString(zvolenápoložka, "Path", "error")
         Try
             ' This takes the last four characters as the extension. A path shorter than four
             ' characters throws and closes the form. The comparison below is case-sensitive, so a
             ' path ending in ".LNK" takes the plain-file branch.
-            prnsl = prnsl.Substring(prnsl.Length - 4, 4)
+            extension = extension.Substring(extension.Length - 4, 4)
         Catch ex As Exception
             MsgBox("Interní chyba. Program bude ukončen")
             Me.Close()
             Exit Sub
         End Try
-        If prnsl = ".lnk" Then
+        If extension = ".lnk" Then
             ' A shortcut is accepted only when its resolved target exists. A missing target exits
             ' here with its own message.
-            If My.Computer.FileSystem.FileExists(getShorcutPath(ini7.ReadString(zvolenápoložka, "Path", ""))) Then
+            If My.Computer.FileSystem.FileExists(getShortcutPath(ini7.ReadString(zvolenápoložka, "Path", ""))) Then
                 soubor = True
             Else
                 MsgBox("Položku nelze spustit: Cíl ze zástupce nenalezen", MsgBoxStyle.Critical)
@@ -124,10 +124,10 @@ Partial Public Class Form1
             ElseIf message = "potvrzeno" Or ini7.ReadString(zvolenápoložka, "Message", "") = "" Then
                 ' Both counters go up by one before createTop10, so the top list already includes
                 ' this start.
-                Dim tese As Integer = ini7.ReadInteger(zvolenápoložka, "Score", 0)
-                ini7.Write(zvolenápoložka, "Score", tese + 1)
-                tese = ini7.ReadInteger("Global", "Score", 0)
-                ini7.Write("Global", "Score", tese + 1)
+                Dim skore As Integer = ini7.ReadInteger(zvolenápoložka, "Score", 0)
+                ini7.Write(zvolenápoložka, "Score", skore + 1)
+                skore = ini7.ReadInteger("Global", "Score", 0)
+                ini7.Write("Global", "Score", skore + 1)
                 createTop10()
 
                 ' The shift runs from the oldest slot down, so each slot is copied before it is
@@ -171,10 +171,10 @@ Partial Public Class Form1
                 rtboxMess.Text = ini7.ReadString(zvolenápoložka, "Message", "")
                 panZpráva.Visible = True
             ElseIf message = "potvrzeno" Or ini7.ReadString(zvolenápoložka, "Message", "") = "" Then
-                Dim tese As Integer = ini7.ReadInteger(zvolenápoložka, "Score", 0)
-                ini7.Write(zvolenápoložka, "Score", tese + 1)
-                tese = ini7.ReadInteger("Global", "Score", 0)
-                ini7.Write("Global", "Score", tese + 1)
+                Dim skore As Integer = ini7.ReadInteger(zvolenápoložka, "Score", 0)
+                ini7.Write(zvolenápoložka, "Score", skore + 1)
+                skore = ini7.ReadInteger("Global", "Score", 0)
+                ini7.Write("Global", "Score", skore + 1)
                 createTop10()
 
                 ini7.Write("LastStart", "ls9", ini7.ReadString("LastStart", "ls8", ""))
@@ -266,7 +266,7 @@ Partial Public Class Form1
     Private Sub tbCíl_TextChanged(sender As System.Object, e As System.EventArgs) Handles tbCíl.TextChanged
         ' The box is 436 wide when the shortcut target exists or gspExist is "nolnk". Otherwise it
         ' is 353 wide.
-        If My.Computer.FileSystem.FileExists(getShorcutPath(tbCíl.Text)) = False Then
+        If My.Computer.FileSystem.FileExists(getShortcutPath(tbCíl.Text)) = False Then
             If gspExist = "nolnk" Then
                 tbCíl.Size = New Size(436, 20)
             Else

@@ -21,7 +21,7 @@ Partial Public Class Form1
     Dim ini As New IniReader(My.Application.Info.DirectoryPath & "\set.ini")
     Dim ini7 As New IniReader(apppath & "data7.ini")
 
-    Private actPokusůZkývá As Integer = 7
+    Private actPokusůZbývá As Integer = 7
 
     Dim pcverze As String = "8.0"
     Dim oznaceniprogramu As String = "1980"

@@ -31,7 +31,7 @@ Partial Public Class Form1
 
 
     Private Sub timKontrolaAktualizace_Tick(sender As System.Object, e As System.EventArgs) Handles timKontrolaAktualizace.Tick
-        If actPokusůZkývá = 0 Then timKontrolaAktualizace.Enabled = False Else actPokusůZkývá -= 1
+        If actPokusůZbývá = 0 Then timKontrolaAktualizace.Enabled = False Else actPokusůZbývá -= 1
         Dim verze As String
         Try
             FileOpen(1, My.Application.Info.DirectoryPath & "\dwn.txt", OpenMode.Input)
@@ -57,8 +57,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnStáhnouNovouVerzi_Click(sender As System.Object, e As System.EventArgs) Handles btnStáhnouNovouVerzi.Click
-        Dim name As New WebBrowser
-        name.Url = New Uri("https://vendor.example/download/ges.exe")
+        Dim prohlížeč As New WebBrowser
+        prohlížeč.Url = New Uri("https://vendor.example/download/ges.exe")
     End Sub
 
     Private Sub timNeaktivováno_Tick(sender As System.Object, e As System.EventArgs) Handles timNeaktivováno.Tick
@@ -89,7 +89,7 @@ Partial Public Class Form1
                 item1.Title = ini.ReadString("JumpList", "Item1Name", "")
                 item1.Arguments = Chr(34) & ini.ReadString("JumpList", "Item1Name", "") & Chr(34)
                 Try
-                    item1.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item1Name", ""), "Path", "")), 0)
+                    item1.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item1Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -106,7 +106,7 @@ Partial Public Class Form1
                 item2.Title = ini.ReadString("JumpList", "Item2Name", "")
                 item2.Arguments = Chr(34) & ini.ReadString("JumpList", "Item2Name", "") & Chr(34)
                 Try
-                    item2.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", "")), 0)
+                    item2.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -123,7 +123,7 @@ Partial Public Class Form1
                 item3.Title = ini.ReadString("JumpList", "Item3Name", "")
                 item3.Arguments = Chr(34) & ini.ReadString("JumpList", "Item3Name", "") & Chr(34)
                 Try
-                    item3.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", "")), 0)
+                    item3.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -141,7 +141,7 @@ Partial Public Class Form1
                 item4.Title = ini.ReadString("JumpList", "Item4Name", "")
                 item4.Arguments = Chr(34) & ini.ReadString("JumpList", "Item4Name", "") & Chr(34)
                 Try
-                    item4.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", "")), 0)
+                    item4.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -159,7 +159,7 @@ Partial Public Class Form1
                 item5.Title = ini.ReadString("JumpList", "Item5Name", "")
                 item5.Arguments = Chr(34) & ini.ReadString("JumpList", "Item5Name", "") & Chr(34)
                 Try
-                    item5.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", "")), 0)
+                    item5.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -177,7 +177,7 @@ Partial Public Class Form1
                 item6.Title = ini.ReadString("JumpList", "Item6Name", "")
                 item6.Arguments = Chr(34) & ini.ReadString("JumpList", "Item6Name", "") & Chr(34)
                 Try
-                    item6.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", "")), 0)
+                    item6.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -195,7 +195,7 @@ Partial Public Class Form1
                 item7.Title = ini.ReadString("JumpList", "Item7Name", "")
                 item7.Arguments = Chr(34) & ini.ReadString("JumpList", "Item7Name", "") & Chr(34)
                 Try
-                    item7.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", "")), 0)
+                    item7.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -213,7 +213,7 @@ Partial Public Class Form1
                 item8.Title = ini.ReadString("JumpList", "Item8Name", "")
                 item8.Arguments = Chr(34) & ini.ReadString("JumpList", "Item8Name", "") & Chr(34)
                 Try
-                    item8.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", "")), 0)
+                    item8.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -231,7 +231,7 @@ Partial Public Class Form1
                 item9.Title = ini.ReadString("JumpList", "Item9Name", "")
                 item9.Arguments = Chr(34) & ini.ReadString("JumpList", "Item9Name", "") & Chr(34)
                 Try
-                    item9.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", "")), 0)
+                    item9.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try
@@ -249,7 +249,7 @@ Partial Public Class Form1
                 item10.Title = ini.ReadString("JumpList", "Item10Name", "")
                 item10.Arguments = Chr(34) & ini.ReadString("JumpList", "Item10Name", "") & Chr(34)
                 Try
-                    item10.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShorcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", "")), 0)
+                    item10.IconReference = New Microsoft.WindowsAPICodePack.Shell.IconReference(getShortcutPath(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", "")), 0)
                 Catch ex As Exception
 
                 End Try

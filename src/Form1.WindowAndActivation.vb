@@ -6,7 +6,7 @@ Imports System.Math
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub XtraTabControl2_SelectedPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles TabControl.SelectedPageChanged
+    Private Sub TabControl_SelectedPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles TabControl.SelectedPageChanged
         If TabControl.SelectedTabPageIndex = 4 Then 'Load keys
             Try
                 Me.KryptonListBox1.Items.Clear()
@@ -27,7 +27,7 @@ Partial Public Class Form1
             End Try
         ElseIf TabControl.SelectedTabPageIndex = 1 Then 'Discovery tagpage
 
-            If Tab01Discovery.IsBusy Then TabO1Discovery_DoWork(Nothing, Nothing) Else Tab01Discovery.RunWorkerAsync()
+            If Tab01Discovery.IsBusy Then Tab01Discovery_DoWork(Nothing, Nothing) Else Tab01Discovery.RunWorkerAsync()
 
             Dim sou As String
 
@@ -315,8 +315,8 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub TabO1Discovery_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Tab01Discovery.DoWork
-        If InvokeRequired Then Invoke(New DoWorkEventHandler(AddressOf TabO1Discovery_DoWork), sender, e) : Exit Sub
+    Private Sub Tab01Discovery_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Tab01Discovery.DoWork
+        If InvokeRequired Then Invoke(New DoWorkEventHandler(AddressOf Tab01Discovery_DoWork), sender, e) : Exit Sub
         If btnSTop.Checked = True Then
             loadtop()
         End If
