@@ -76,7 +76,7 @@ Partial Public Class Form1
         If bgLoadIconItems.IsBusy Then bgLoadIconItems_DoWork(Nothing, Nothing) Else bgLoadIconItems.RunWorkerAsync()
         pbImage.Image = My.Resources.GES_logobanner
         ' The global score must be numeric; CInt throws on any other text.
-        skore = ini7.ReadString("Global", "Score", CStr(0))
+        skore = ini7.ReadString("Global", "Score", "0")
         pbScore.Properties.Maximum = CInt(skore)
         pbScore.Text = skore
     End Sub
@@ -125,7 +125,7 @@ Partial Public Class Form1
             lblLabel.Text = "Spouštějte jednoduše :-)"
             txDescription.Text = "Zvolená umístění je prázdné." & vbCrLf & "V editoru položek můžete na toto místo napojit libovolnou položku."
             pbImage.Image = My.Resources.GES_logobanner
-            Dim skore As String = ini7.ReadString("Global", "Score", CStr(0))
+            Dim skore As String = ini7.ReadString("Global", "Score", "0")
             pbScore.Properties.Maximum = CInt(skore)
             pbScore.Text = skore
         Else
@@ -137,12 +137,12 @@ Partial Public Class Form1
             ' relative to the leader. This relies on createTop10 having written ts0. The default
             ' of 1 applies when that item has no score.
             Dim maxSkore As Integer = ini7.ReadInteger(ini7.ReadString("TopScore", "ts0"), "Score", 1)
-            Dim skorePoložky As Integer = ini7.ReadInteger(zvolenápoložka, "Score", CInt("0"))
+            Dim skorePoložky As Integer = ini7.ReadInteger(zvolenápoložka, "Score", 0)
             pbScore.Properties.Maximum = maxSkore
             Try
                 pbScore.Text = CStr(skorePoložky)
             Catch ex As Exception
-                pbScore.Text = CStr(0)
+                pbScore.Text = "0"
                 ini7.Write(zvolenápoložka, "Score", 0)
             End Try
             ' Must come before RunWorkerAsync, because the worker reads the item's INI section
@@ -382,14 +382,12 @@ Partial Public Class Form1
     Public Sub createTop10()
         Dim i As Integer
         Dim ts(999) As String
-        Dim zcomp As String
         For i = 0 To 999 Step 1
             Dim názevPoložky As String = ini7.ReadString("AllItems", "ai" & i + 1, "")
-            Dim lblscore As Integer = ini7.ReadInteger(názevPoložky, "score", 0)
+            Dim skorePoložky As Integer = ini7.ReadInteger(názevPoložky, "score", 0)
             ' Pads the score to ten digits, the widest Integer, so that string sorting matches
             ' numeric order. For example, score 7 for "Doom" becomes "0000000007Doom".
-            zcomp = Format(lblscore, "0000000000")
-            ts(i) = zcomp & názevPoložky
+            ts(i) = Format(skorePoložky, "0000000000") & názevPoložky
         Next
         ' Sort then reverse gives the highest score first. Equal scores end up ordered by name in
         ' reverse. Empty slots become "0000000000" and sort last.
@@ -397,10 +395,8 @@ Partial Public Class Form1
         Array.Reverse(ts)
 
         For i = 0 To 9 Step 1
-            zcomp = ts(i)
             ' Drops the ten-digit score prefix so that only the item name is stored.
-            zcomp = zcomp.Remove(0, 10)
-            ini7.Write("TopScore", "ts" & i, zcomp)
+            ini7.Write("TopScore", "ts" & i, ts(i).Remove(0, 10))
         Next
 
     End Sub

@@ -111,7 +111,7 @@ Partial Public Class Form1
     Private Sub tbCíl_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles tbCíl.DragDrop
         ' Only the first of several dropped files is used.
         Dim files As Array = e.Data.GetData("FileNameW", False)
-        tbCíl.Text = ((files.GetValue(0)))
+        tbCíl.Text = files.GetValue(0)
     End Sub
 
 
@@ -123,7 +123,7 @@ Partial Public Class Form1
 
     Private Sub tbObrázek1_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles tbObrázek1.DragDrop
         Dim files As Array = e.Data.GetData("FileNameW", False)
-        tbObrázek1.Text = ((files.GetValue(0)))
+        tbObrázek1.Text = files.GetValue(0)
     End Sub
 
     Private Sub tbObrázek1_DragOver(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles tbObrázek1.DragOver
@@ -132,7 +132,7 @@ Partial Public Class Form1
 
     Private Sub tbObrázek2_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles tbObrázek2.DragDrop
         Dim files As Array = e.Data.GetData("FileNameW", False)
-        tbObrázek2.Text = ((files.GetValue(0)))
+        tbObrázek2.Text = files.GetValue(0)
     End Sub
 
     Private Sub tbObrázek2_DragOver(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles tbObrázek2.DragOver
@@ -184,14 +184,11 @@ Partial Public Class Form1
             My.Computer.FileSystem.CreateDirectory(apppath & "thumbnails")
             Dim copiedImage As Image = My.Computer.Clipboard.GetImage
             pbTest.Image = copiedImage
-            ' pb keeps the clipboard image as the source for the resize after pbTest.Image is
-            ' replaced.
-            Dim pb As Image = pbTest.Image
             Dim ratio As Single = CSng(copiedImage.Width / copiedImage.Height)
             ' The width is fixed at 442 and the height keeps the aspect ratio. For example,
             ' 1920x1080 gives a ratio of about 1.778 and a height of 442 / 1.778 ≈ 248.6, stored
             ' as 249.
-            pbTest.Image = New Bitmap(pb, 442, 442 / ratio)
+            pbTest.Image = New Bitmap(copiedImage, 442, 442 / ratio)
             Try
                 Try
                     ' A failed delete is ignored. Save below either overwrites the file or reports
@@ -227,9 +224,8 @@ Partial Public Class Form1
             My.Computer.FileSystem.CreateDirectory(apppath & "thumbnails")
             Dim copiedImage As Image = My.Computer.Clipboard.GetImage
             pbTest.Image = copiedImage
-            Dim pb As Image = pbTest.Image
             Dim ratio As Single = CSng(copiedImage.Width / copiedImage.Height)
-            pbTest.Image = New Bitmap(pb, 442, 442 / ratio)
+            pbTest.Image = New Bitmap(copiedImage, 442, 442 / ratio)
             Try
                 Try
                     My.Computer.FileSystem.DeleteFile(apppath & "thumbnails\" & tbNázev.Text & "2" & ".jpg")

@@ -11,13 +11,11 @@ Partial Public Class Form1
 
     Private Sub bgwActDateDown_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwActDateDown.DoWork
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\dwn.txt")
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\dwn.txt") Then
                 My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\dwn.txt")
             End If
             My.Computer.Network.DownloadFile("http://vendor.example/aktual/verges.txt", My.Application.Info.DirectoryPath & "\dwn", Nothing, Nothing, False, 999999, True)
-            Dim existB As Boolean = My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\dwn")
-            If existB = True Then
+            If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\dwn") Then
                 My.Computer.FileSystem.RenameFile(My.Application.Info.DirectoryPath & "\dwn", "dwn.txt")
             End If
         Catch ex As Exception
@@ -83,8 +81,7 @@ Partial Public Class Form1
         Dim cf As New JumpListCustomCategory("Připojené položky")
         Dim item1 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item1Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item1Name", ""), "Path", "")) Then
                 item1 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item1.Title = ini.ReadString("JumpList", "Item1Name", "")
                 item1.Arguments = Chr(34) & ini.ReadString("JumpList", "Item1Name", "") & Chr(34)
@@ -100,8 +97,7 @@ Partial Public Class Form1
         End Try
         Dim item2 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item2Name", ""), "Path", "")) Then
                 item2 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item2.Title = ini.ReadString("JumpList", "Item2Name", "")
                 item2.Arguments = Chr(34) & ini.ReadString("JumpList", "Item2Name", "") & Chr(34)
@@ -117,8 +113,7 @@ Partial Public Class Form1
         End Try
         Dim item3 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item3Name", ""), "Path", "")) Then
                 item3 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item3.Title = ini.ReadString("JumpList", "Item3Name", "")
                 item3.Arguments = Chr(34) & ini.ReadString("JumpList", "Item3Name", "") & Chr(34)
@@ -135,8 +130,7 @@ Partial Public Class Form1
         End Try
         Dim item4 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item4Name", ""), "Path", "")) Then
                 item4 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item4.Title = ini.ReadString("JumpList", "Item4Name", "")
                 item4.Arguments = Chr(34) & ini.ReadString("JumpList", "Item4Name", "") & Chr(34)
@@ -153,8 +147,7 @@ Partial Public Class Form1
         End Try
         Dim item5 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item5Name", ""), "Path", "")) Then
                 item5 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item5.Title = ini.ReadString("JumpList", "Item5Name", "")
                 item5.Arguments = Chr(34) & ini.ReadString("JumpList", "Item5Name", "") & Chr(34)
@@ -171,8 +164,7 @@ Partial Public Class Form1
         End Try
         Dim item6 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item6Name", ""), "Path", "")) Then
                 item6 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item6.Title = ini.ReadString("JumpList", "Item6Name", "")
                 item6.Arguments = Chr(34) & ini.ReadString("JumpList", "Item6Name", "") & Chr(34)
@@ -189,8 +181,7 @@ Partial Public Class Form1
         End Try
         Dim item7 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item7Name", ""), "Path", "")) Then
                 item7 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item7.Title = ini.ReadString("JumpList", "Item7Name", "")
                 item7.Arguments = Chr(34) & ini.ReadString("JumpList", "Item7Name", "") & Chr(34)
@@ -207,8 +198,7 @@ Partial Public Class Form1
         End Try
         Dim item8 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item8Name", ""), "Path", "")) Then
                 item8 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item8.Title = ini.ReadString("JumpList", "Item8Name", "")
                 item8.Arguments = Chr(34) & ini.ReadString("JumpList", "Item8Name", "") & Chr(34)
@@ -225,8 +215,7 @@ Partial Public Class Form1
         End Try
         Dim item9 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item9Name", ""), "Path", "")) Then
                 item9 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item9.Title = ini.ReadString("JumpList", "Item9Name", "")
                 item9.Arguments = Chr(34) & ini.ReadString("JumpList", "Item9Name", "") & Chr(34)
@@ -243,8 +232,7 @@ Partial Public Class Form1
         End Try
         Dim item10 As JumpListLink
         Try
-            Dim existA As Boolean = My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", ""))
-            If existA = True Then
+            If My.Computer.FileSystem.FileExists(ini7.ReadString(ini.ReadString("JumpList", "Item10Name", ""), "Path", "")) Then
                 item10 = New JumpListLink(apppath & "/GesQRun.exe", Me.Text)
                 item10.Title = ini.ReadString("JumpList", "Item10Name", "")
                 item10.Arguments = Chr(34) & ini.ReadString("JumpList", "Item10Name", "") & Chr(34)
