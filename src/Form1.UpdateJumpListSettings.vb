@@ -363,7 +363,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub KryptonButton2_Click_1(sender As System.Object, e As System.EventArgs) Handles KryptonButton2.Click
+    Private Sub KryptonButton2_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton2.Click
         Try
             Process.Start("mailto:support@vendor.example")
         Catch ex As Exception

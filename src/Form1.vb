@@ -6,8 +6,6 @@ Imports Gold_EasyStart.workIni
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' A Code Pack JumpList reaches the taskbar only after Refresh is called. Jump lists exist only
     ''' from Windows 7 on, and TaskbarManager.IsPlatformSupported tells whether one can be used.
