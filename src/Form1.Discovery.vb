@@ -96,6 +96,13 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
+    ''' Loads a picture from a copy of the file in memory, so the file is not held open.
+    ''' </summary>
+    Public Function loadImage(ByVal path As String) As Image
+        Return Image.FromStream(New MemoryStream(File.ReadAllBytes(path)))
+    End Function
+
+    ''' <summary>
     ''' Reads a .lnk file's target through late-bound WScript.Shell COM. Returns Nothing and sets
     ''' gspExist to "nolnk" when the shortcut can't be read. gspExist is reset on every call, so it
     ''' describes only the last call.
@@ -174,7 +181,7 @@ Partial Public Class Form1
             Try
                 ' The default "-" is not a valid file, so a missing key throws here and falls
                 ' through to the next fallback.
-                Dim obrázek As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
+                Dim obrázek As System.Drawing.Image = loadImage(ini7.ReadString(lblNázev.Text, imgpath, "-"))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 pbImage.Image = obrázek
                 KryptonCheckButton21.Checked = True
@@ -184,7 +191,7 @@ Partial Public Class Form1
             ' imgpath is rewritten to the image being tried and keeps that value after this call.
             imgpath = "Image2"
             Try
-                Dim obrázek As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
+                Dim obrázek As System.Drawing.Image = loadImage(ini7.ReadString(lblNázev.Text, imgpath, "-"))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 KryptonCheckButton22.Checked = True
                 pbImage.Image = obrázek
@@ -203,7 +210,7 @@ Partial Public Class Form1
         End If
         If imgpath = "Image2" Then
             Try
-                Dim obrázek As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
+                Dim obrázek As System.Drawing.Image = loadImage(ini7.ReadString(lblNázev.Text, imgpath, "-"))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 pbImage.Image = obrázek
                 KryptonCheckButton22.Checked = True
@@ -212,7 +219,7 @@ Partial Public Class Form1
             End Try
             imgpath = "Image1"
             Try
-                Dim obrázek As System.Drawing.Image = Bitmap.FromStream(New MemoryStream(File.ReadAllBytes(ini7.ReadString(lblNázev.Text, imgpath, "-"))))
+                Dim obrázek As System.Drawing.Image = loadImage(ini7.ReadString(lblNázev.Text, imgpath, "-"))
                 pbImage.SizeMode = PictureBoxSizeMode.Zoom
                 pbImage.Image = obrázek
                 KryptonCheckButton21.Checked = True

@@ -143,7 +143,7 @@ Partial Public Class Form1
         Try
             ' Both image fields share pbTest, so the field changed last is the one shown. An empty
             ' field throws here and is passed over silently.
-            pbTest.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(tbObrázek1.Text)))
+            pbTest.Image = loadImage(tbObrázek1.Text)
         Catch ex As Exception
             If tbObrázek1.Text = "" Then
             Else
@@ -158,7 +158,7 @@ Partial Public Class Form1
 
     Private Sub tbObrázek2_TextChanged(sender As System.Object, e As System.EventArgs) Handles tbObrázek2.TextChanged
         Try
-            pbTest.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(tbObrázek2.Text)))
+            pbTest.Image = loadImage(tbObrázek2.Text)
         Catch ex As Exception
             If tbObrázek2.Text = "" Then
             Else
